@@ -29,14 +29,19 @@ Public Class frmHelp
 
     Private Sub doResize()
         ' 842 and 595 are the picture's height and width, so scrolling stops once the picture's
-        ' far edge reaches the window edge. A window taller than 842 gives a negative Maximum,
-        ' which also pulls Minimum below zero.
-        VScrollBar1.Maximum = (842 - Me.Height)
-        HScrollBar1.Maximum = (595 - Me.Width)
+        ' far edge reaches the client area's edge. Dragging stops at Maximum - LargeChange + 1,
+        ' and LargeChange is 10, so 9 is added. A client area taller than 851 gives a negative
+        ' Maximum, which also pulls Minimum below zero.
+        VScrollBar1.Maximum = (842 - Me.ClientSize.Height + 9)
+        HScrollBar1.Maximum = (595 - Me.ClientSize.Width + 9)
 
         ' Raising Minimum back to 0 also lifts Maximum to 0, leaving no scroll room.
         If VScrollBar1.Minimum < 0 Then VScrollBar1.Minimum = 0
         If HScrollBar1.Minimum < 0 Then HScrollBar1.Minimum = 0
+
+        ' A smaller Maximum pulls Value down without a Scroll event, so the picture follows here.
+        PictureBox1.Top = 0 - VScrollBar1.Value
+        PictureBox1.Left = 0 - HScrollBar1.Value
 
         If PictureBox1.Width < Me.Width Then
             HScrollBar1.Visible = False

@@ -15,6 +15,10 @@ Public Class HelpWindowTests
             ScrollTo(form.VScrollBar1, 100)
             Assert.Equal(-100, form.PictureBox1.Top)
             Assert.Equal("100", form.Label1.Text)
+
+            ' Dragged to the end, the bar stops at Maximum - LargeChange + 1: the picture's bottom row shows.
+            ScrollTo(form.VScrollBar1, form.VScrollBar1.Maximum - form.VScrollBar1.LargeChange + 1)
+            Assert.Equal(form.ClientSize.Height, form.PictureBox1.Bottom)
         End Using
     End Sub
 
@@ -43,8 +47,8 @@ Public Class HelpWindowTests
             form.Size = New Size(400, 300)
             Assert.True(form.VScrollBar1.Visible)
             Assert.True(form.HScrollBar1.Visible)
-            Assert.Equal(842 - form.Height, form.VScrollBar1.Maximum)
-            Assert.Equal(595 - form.Width, form.HScrollBar1.Maximum)
+            Assert.Equal(842 - form.ClientSize.Height + form.VScrollBar1.LargeChange - 1, form.VScrollBar1.Maximum)
+            Assert.Equal(595 - form.ClientSize.Width + form.HScrollBar1.LargeChange - 1, form.HScrollBar1.Maximum)
         End Using
     End Sub
 
